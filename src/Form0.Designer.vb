@@ -63,6 +63,7 @@ Partial Class Form0
         Me.ToolStripStatusLabel1 = New System.Windows.Forms.ToolStripStatusLabel()
         Me.BackgroundWorker1 = New System.ComponentModel.BackgroundWorker()
         Me.RandomizerSSToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.RaSPToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.MenuStrip1.SuspendLayout()
         Me.StatusStrip1.SuspendLayout()
         Me.SuspendLayout()
@@ -78,7 +79,7 @@ Partial Class Form0
         '
         'WindowToolStripMenuItem
         '
-        Me.WindowToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.SIMEI7ToolStripMenuItem, Me.RandomizerToolStripMenuItem, Me.RandomizerSSToolStripMenuItem, Me.RandomizerNNToolStripMenuItem, Me.AnswerHiderToolStripMenuItem, Me.TimerToolStripMenuItem, Me.DigitalTextbookToolStripMenuItem, Me.ToolStripSeparator1, Me.PCLockerToolStripMenuItem, Me.ToolStripSeparator2, Me.SettingsToolStripMenuItem})
+        Me.WindowToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.SIMEI7ToolStripMenuItem, Me.RandomizerToolStripMenuItem, Me.RandomizerSSToolStripMenuItem, Me.RandomizerNNToolStripMenuItem, Me.RaSPToolStripMenuItem, Me.AnswerHiderToolStripMenuItem, Me.TimerToolStripMenuItem, Me.DigitalTextbookToolStripMenuItem, Me.ToolStripSeparator1, Me.PCLockerToolStripMenuItem, Me.ToolStripSeparator2, Me.SettingsToolStripMenuItem})
         Me.WindowToolStripMenuItem.Name = "WindowToolStripMenuItem"
         Me.WindowToolStripMenuItem.Size = New System.Drawing.Size(79, 20)
         Me.WindowToolStripMenuItem.Text = "ウィンドウ(&W)"
@@ -317,6 +318,12 @@ Partial Class Form0
         Me.RandomizerSSToolStripMenuItem.Size = New System.Drawing.Size(164, 22)
         Me.RandomizerSSToolStripMenuItem.Text = "RandomizerS(&S)"
         '
+        'RaSPToolStripMenuItem
+        '
+        Me.RaSPToolStripMenuItem.Name = "RaSPToolStripMenuItem"
+        Me.RaSPToolStripMenuItem.Size = New System.Drawing.Size(164, 22)
+        Me.RaSPToolStripMenuItem.Text = "RaSP(&E)"
+        '
         'Form0
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 12.0!)
@@ -377,5 +384,6 @@ Partial Class Form0
     Friend WithEvents ToolStripSeparator2 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents RandomizerNNToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents RandomizerSSToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents RaSPToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
 
 End Class

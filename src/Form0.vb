@@ -102,11 +102,11 @@ Public Class Form0
     End Sub
 
     Private Sub MSecondToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles MSecondToolStripMenuItem.Click
-
+        MFirstToolStripMenuItem_Click(sender, e)
     End Sub
 
     Private Sub MThirdToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles MThirdToolStripMenuItem.Click
-
+        MFirstToolStripMenuItem_Click(sender, e)
     End Sub
 
     Private Sub SFirstToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles SFirstToolStripMenuItem.Click
@@ -116,16 +116,16 @@ Public Class Form0
     End Sub
 
     Private Sub SSecondToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles SSecondToolStripMenuItem.Click
-
+        MFirstToolStripMenuItem_Click(sender, e)
     End Sub
 
     Private Sub SThirdToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles SThirdToolStripMenuItem.Click
-
+        MFirstToolStripMenuItem_Click(sender, e)
     End Sub
 
 
     Private Sub JapaneseToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles JapaneseToolStripMenuItem.Click
-
+        MFirstToolStripMenuItem_Click(sender, e)
     End Sub
 
     Private Sub CFirstToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles CFirstToolStripMenuItem.Click
@@ -145,11 +145,11 @@ Public Class Form0
     End Sub
 
     Private Sub EFirstToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles EFirstToolStripMenuItem.Click
-
+        MFirstToolStripMenuItem_Click(sender, e)
     End Sub
 
     Private Sub ESecondToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ESecondToolStripMenuItem.Click
-
+        MFirstToolStripMenuItem_Click(sender, e)
     End Sub
 
     ''' <summary>
@@ -177,7 +177,7 @@ Public Class Form0
 
 
     Private Sub EThirdToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles EThirdToolStripMenuItem.Click
-
+        MFirstToolStripMenuItem_Click(sender, e)
     End Sub
 
     Private Sub SIMEI5ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles SIMEI7ToolStripMenuItem.Click
@@ -187,6 +187,12 @@ Public Class Form0
     Private Sub RandomizerNNToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles RandomizerNNToolStripMenuItem.Click
 
         Dim f As New RandN
+        f.MdiParent = Me
+        f.Show()
+    End Sub
+
+    Private Sub RaSPToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles RaSPToolStripMenuItem.Click
+        Dim f As New RaSP
         f.MdiParent = Me
         f.Show()
     End Sub

@@ -50,7 +50,11 @@ Public Class Form2n
                         Exit Do
                     End Try
                 Case 2 'text
-                    Print(2, Dgv_main.CurrentCell.Value + vbCrLf)
+                    Try
+                        Print(2, Dgv_main.CurrentCell.Value.ToString + vbCrLf)
+                    Catch ex As NullReferenceException
+                        Exit Do
+                    End Try
             End Select
 
         Loop

@@ -207,8 +207,8 @@ Module MainModule
                     Next
                     Return M_Output
                 Case False
-                    Dim N_Input() As String = Split(Value, " ")
-                    Dim N_Output(N_Input.Length) As Char
+                    Dim N_Input() As String = Value.Split(New Char() {" "c}, StringSplitOptions.RemoveEmptyEntries)
+                    Dim N_Output(N_Input.Length - 1) As Char
                     For I As Integer = 0 To N_Input.Length - 1
                         For II As Integer = 1 To N_Input(I).Length
                             Select Case Mid(N_Input(I), II, 1)
@@ -281,7 +281,7 @@ Module MainModule
             Next
             getnowclass.Ds = nowtime.Subtract(getnowclass.stime.Value)
             getnowclass.De = getnowclass.etime.Value.Subtract(nowtime)
-            getnowclass.percent = Math.Round(getnowclass.etime.Value.Subtract(getnowclass.stime.Value).Ticks / getnowclass.Ds.Ticks)
+            getnowclass.percent = Math.Round(100 * getnowclass.Ds.Ticks / getnowclass.etime.Value.Subtract(getnowclass.stime.Value).Ticks)
         End Function
 
         ''' <summary>

@@ -4,19 +4,19 @@ Public Class RandN
     Public S_names(99) As String
     Private Sub Txt_data_LostFocus(sender As Object, e As EventArgs) Handles Txt_data.LostFocus
         ' The 100-line limit matches the size of B_chk and S_names.
-        If Split(Txt_data.Text, vbCrLf).Length > 100 Then
+        If Split(Txt_data.Text, Environment.NewLine).Length > 100 Then
             MsgBox("人数が最大（100人）を超えています。", vbExclamation)
             Txt_data.Focus()
             Txt_data.Text = ""
         Else
             Txt_data.Enabled = False
-            S_names = Split(Txt_data.Text, vbCrLf)
+            S_names = Split(Txt_data.Text, Environment.NewLine)
             ' Pads back to 100 slots so indexes up to 99 stay valid after Split returns a shorter
             ' array.
             ReDim Preserve S_names(99)
-            Lbl_fifth.Text = "最大100人、現在" & Split(Txt_data.Text, vbCrLf).Length.ToString & "人"
+            Lbl_fifth.Text = "最大100人、現在" & Split(Txt_data.Text, Environment.NewLine).Length.ToString & "人"
             Num_min.Value = 1
-            Num_max.Value = Split(Txt_data.Text, vbCrLf).Length
+            Num_max.Value = Split(Txt_data.Text, Environment.NewLine).Length
         End If
     End Sub
 

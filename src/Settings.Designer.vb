@@ -15,4 +15,16 @@ Friend NotInheritable Class Settings
             Return defaultInstance
         End Get
     End Property
+
+    <Global.System.Configuration.UserScopedSettingAttribute(),  _
+     Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.Configuration.DefaultSettingValueAttribute("-1")>  _
+    Public Property st1() As Integer
+        Get
+            Return CType(Me("st1"),Integer)
+        End Get
+        Set
+            Me("st1") = value
+        End Set
+    End Property
 End Class

@@ -1,0 +1,90 @@
+Imports System.Reflection
+
+''' <summary>
+''' Drives the program's forms on the test thread (the runner is started with -maxthreads 1, so all
+''' tests share one thread and so one default instance of Form0).
+''' </summary>
+Module Helpers
+    ''' <summary>
+    ''' Every test class joins this collection, whose fixture disposes the forms left open at the
+    ''' end and collects them: Mono's shutdown finalizers crash the runner on what is left.
+    ''' </summary>
+    <CollectionDefinition("forms")>
+    Public Class FormsCollection
+        Implements ICollectionFixture(Of FormsFixture)
+    End Class
+
+    Public Class FormsFixture
+        Implements IDisposable
+        Sub Dispose() Implements IDisposable.Dispose
+            For Each f In Application.OpenForms.OfType(Of Form).ToList()
+                f.Dispose()
+            Next
+            ' Mono finalizes at exit even what was disposed; collected now, it is not finalized.
+            GC.Collect()
+            GC.WaitForPendingFinalizers()
+            GC.Collect()
+        End Sub
+    End Class
+
+    ''' <summary>The main window as the program joins it: Form0's default instance, shown.</summary>
+    Function Main0() As Form0
+        Dim f0 = _garleRio.My.MyProject.Forms.Form0
+        If Not f0.Visible Then f0.Show()
+        Return f0
+    End Function
+
+    ''' <summary>The newest MDI child of type T that a click on item (menu item or button) opened.</summary>
+    Function Opened(Of T As Form)(item As Object) As T
+        item.PerformClick()
+        Return Main0().MdiChildren.OfType(Of T).Last
+    End Function
+
+    ''' <summary>Runs the message loop until done gives True or the time is up.</summary>
+    Sub Pump(done As Func(Of Boolean), Optional seconds As Double = 10)
+        Dim limit = Now.AddSeconds(seconds)
+        Do Until done() Or Now > limit
+            Application.DoEvents()
+        Loop
+    End Sub
+
+    ''' <summary>
+    ''' Runs act; the first modal window it opens (a message box or a file dialog) is handed to
+    ''' answer, or closed. Returns the message box's text, the dialog's caption, or Nothing when no
+    ''' modal window came up.
+    ''' </summary>
+    Function Modal(act As Action, Optional answer As Action(Of Form) = Nothing) As String
+        Dim shown As String = Nothing, window As Form = Nothing
+        Dim t As New Timer With {.Interval = 50}
+        AddHandler t.Tick,
+            Sub()
+                window = Application.OpenForms.OfType(Of Form).FirstOrDefault(Function(o) o.Modal)
+                If window Is Nothing Then Exit Sub
+                t.Stop()
+                Dim text = window.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
+                shown = If(text Is Nothing, window.Text, text.GetValue(window))
+                If answer Is Nothing Then window.Close() Else answer(window)
+            End Sub
+        t.Start()
+        act()
+        t.Dispose()
+        window?.Dispose()
+        Return shown
+    End Function
+
+    ''' <summary>Runs act and accepts the file dialog it opens with file name path.</summary>
+    Sub WithFile(act As Action, dialog As FileDialog, path As String, filterIndex As Integer)
+        dialog.FileName = path
+        dialog.FilterIndex = filterIndex
+        Assert.NotNull(Modal(act, Sub(f) CType(f.AcceptButton, Button).PerformClick()))
+    End Sub
+
+    ''' <summary>Calls a Protected member, such as a form's WndProc or OnKeyPress.</summary>
+    Sub CallProtected(target As Object, name As String, ParamArray args() As Object)
+        target.GetType().GetMethod(name, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(target, args)
+    End Sub
+
+    Function PrivateField(target As Object, name As String) As Object
+        Return target.GetType().GetField(name, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(target)
+    End Function
+End Module
