@@ -30,7 +30,7 @@ Partial Class lock
         '
         Me.Txt_pass.Anchor = System.Windows.Forms.AnchorStyles.None
         Me.Txt_pass.Font = New System.Drawing.Font("MS UI Gothic", 24.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.Txt_pass.Location = New System.Drawing.Point(50, 80)
+        Me.Txt_pass.Location = New System.Drawing.Point(40, 80)
         Me.Txt_pass.Name = "Txt_pass"
         Me.Txt_pass.Size = New System.Drawing.Size(200, 39)
         Me.Txt_pass.TabIndex = 0
@@ -40,9 +40,9 @@ Partial Class lock
         '
         Me.Btn_lock.Anchor = System.Windows.Forms.AnchorStyles.None
         Me.Btn_lock.Font = New System.Drawing.Font("MS UI Gothic", 24.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.Btn_lock.Location = New System.Drawing.Point(256, 80)
+        Me.Btn_lock.Location = New System.Drawing.Point(246, 75)
         Me.Btn_lock.Name = "Btn_lock"
-        Me.Btn_lock.Size = New System.Drawing.Size(100, 39)
+        Me.Btn_lock.Size = New System.Drawing.Size(120, 50)
         Me.Btn_lock.TabIndex = 1
         Me.Btn_lock.Text = "ロック"
         Me.Btn_lock.UseVisualStyleBackColor = True

@@ -49,26 +49,31 @@ Module Helpers
     End Sub
 
     ''' <summary>
-    ''' Runs act; the first modal window it opens (a message box or a file dialog) is handed to
-    ''' answer, or closed. Returns the message box's text, the dialog's caption, or Nothing when no
-    ''' modal window came up.
+    ''' Runs act; each modal window it opens (a message box or a file dialog) is handed to answer,
+    ''' or closed, once it shows, and again on each tick while it stays. Returns the first one's
+    ''' message box text or caption, or Nothing when no modal window came up.
     ''' </summary>
     Function Modal(act As Action, Optional answer As Action(Of Form) = Nothing) As String
-        Dim shown As String = Nothing, window As Form = Nothing
+        Dim shown As String = Nothing, windows As New List(Of Form)
         Dim t As New Timer With {.Interval = 50}
         AddHandler t.Tick,
             Sub()
-                window = Application.OpenForms.OfType(Of Form).FirstOrDefault(Function(o) o.Modal)
+                Dim window = Application.OpenForms.OfType(Of Form).FirstOrDefault(Function(o) o.Modal And o.Visible)
                 If window Is Nothing Then Exit Sub
-                t.Stop()
-                Dim text = window.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
-                shown = If(text Is Nothing, window.Text, text.GetValue(window))
+                If Not windows.Contains(window) Then
+                    windows.Add(window)
+                    Dim text = window.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
+                    If shown Is Nothing Then shown = If(text Is Nothing, window.Text, text.GetValue(window))
+                End If
                 If answer Is Nothing Then window.Close() Else answer(window)
             End Sub
         t.Start()
-        act()
-        t.Dispose()
-        window?.Dispose()
+        Try
+            act()
+        Finally
+            t.Dispose()
+            windows.ForEach(Sub(w) w.Dispose())
+        End Try
         Return shown
     End Function
 
@@ -76,7 +81,7 @@ Module Helpers
     Sub WithFile(act As Action, dialog As FileDialog, path As String, filterIndex As Integer)
         dialog.FileName = path
         dialog.FilterIndex = filterIndex
-        Assert.NotNull(Modal(act, Sub(f) CType(f.AcceptButton, Button).PerformClick()))
+        Assert.NotNull(Modal(act, Sub(f) f.AcceptButton?.PerformClick()))
     End Sub
 
     ''' <summary>Calls a Protected member, such as a form's WndProc or OnKeyPress.</summary>
