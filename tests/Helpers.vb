@@ -5,26 +5,9 @@ Imports System.Reflection
 ''' tests share one thread and so one default instance of Form0).
 ''' </summary>
 Module Helpers
-    ''' <summary>
-    ''' Every test class joins this collection, whose fixture disposes the forms left open at the
-    ''' end and collects them: Mono's shutdown finalizers crash the runner on what is left.
-    ''' </summary>
+    ''' <summary>Every test class joins this one collection, so that all run in turn on one thread.</summary>
     <CollectionDefinition("forms")>
     Public Class FormsCollection
-        Implements ICollectionFixture(Of FormsFixture)
-    End Class
-
-    Public Class FormsFixture
-        Implements IDisposable
-        Sub Dispose() Implements IDisposable.Dispose
-            For Each f In Application.OpenForms.OfType(Of Form).ToList()
-                f.Dispose()
-            Next
-            ' Mono finalizes at exit even what was disposed; collected now, it is not finalized.
-            GC.Collect()
-            GC.WaitForPendingFinalizers()
-            GC.Collect()
-        End Sub
     End Class
 
     ''' <summary>The main window as the program joins it: Form0's default instance, shown.</summary>
