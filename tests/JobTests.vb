@@ -224,8 +224,10 @@ Public Class JobTests
     <Fact>
     Sub SIMEIData_ExportThenImportBringsTheCountsBack()
         Dim f0 = Main0()
+        Array.Clear(f0.simeilist, 0, 31)
         Array.Clear(f0.simeinot, 0, 31)
         Dim s = Opened(Of SIMEI8)(f0.SIMEI7ToolStripMenuItem)
+        Dim called = Function() s.Flp_num.Controls.Cast(Of Control).Count(Function(b) b.BackColor = f0.simeied)
         s.Btn_simei.PerformClick()
         Dim ioForm = Opened(Of I_O_Form)(s.Btn_io)
         Dim saved = CType(f0.simeilist.Clone(), Integer())
@@ -233,11 +235,12 @@ Public Class JobTests
         WithFile(Sub() ioForm.Button1.PerformClick(), ioForm.SaveFileDialog1, path, 1)
         s.Btn_simei.PerformClick()
         s.Btn_simei.PerformClick()
+        Assert.Equal(2, called())
         WithFile(Sub() ioForm.Button2.PerformClick(), ioForm.OpenFileDialog1, path, 1)
         Assert.Equal(saved, f0.simeilist)
-        s.ShowNumbers()
-        Dim lowest = Enumerable.Range(1, 30).Min(Function(i) saved(i))
-        Assert.All(Enumerable.Range(1, 30).Where(Function(i) saved(i) > lowest), Sub(i) Assert.Equal(f0.simeied, s.Flp_num.Controls(i - 1).BackColor))
+        ' SIMEI8 redraws from the arrays on its timer: only the number saved as called stays black.
+        Pump(Function() called() = 1, 3)
+        Assert.Equal(1, called())
         ioForm.Close()
         s.Close()
     End Sub
