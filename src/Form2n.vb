@@ -15,6 +15,7 @@ Public Class Form2n
         Else
             Dgv_main.Item(csi, cri).Style.BackColor = Color.White
         End If
+        Dgv_main.InvalidateCell(csi, cri)
     End Sub
 
     Private Sub WriteToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles WriteToolStripMenuItem.Click

@@ -9,7 +9,7 @@ Public Class SIMEI8
     Private Sub SIMEI8_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         BackColor = Form0.sbackcolor
         For i = 1 To 30
-            Btn_nums(i) = New Button With {.Text = i.ToString, .Tag = i, .Size = New Size(160, 70), .FlatStyle = FlatStyle.Flat, .ForeColor = Color.Gray, .Font = Btn_simei.Font}
+            Btn_nums(i) = New Button With {.Text = i.ToString, .Tag = i, .Size = New Size(160, 60), .FlatStyle = FlatStyle.Flat, .ForeColor = Color.Gray, .Font = Btn_simei.Font}
             AddHandler Btn_nums(i).Click, AddressOf Btn_nums_Click
             Flp_num.Controls.Add(Btn_nums(i))
         Next

@@ -59,7 +59,7 @@ Partial Class config
         '
         Me.Cmb_key1.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.Cmb_key1.Items.AddRange(New Object() {"なし"})
-        Me.Cmb_key1.Location = New System.Drawing.Point(190, 45)
+        Me.Cmb_key1.Location = New System.Drawing.Point(210, 45)
         Me.Cmb_key1.Name = "Cmb_key1"
         Me.Cmb_key1.Size = New System.Drawing.Size(80, 20)
         Me.Cmb_key1.TabIndex = 3
@@ -76,14 +76,14 @@ Partial Class config
         '
         Me.Cmb_key2.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.Cmb_key2.Items.AddRange(New Object() {"なし"})
-        Me.Cmb_key2.Location = New System.Drawing.Point(190, 75)
+        Me.Cmb_key2.Location = New System.Drawing.Point(210, 75)
         Me.Cmb_key2.Name = "Cmb_key2"
         Me.Cmb_key2.Size = New System.Drawing.Size(80, 20)
         Me.Cmb_key2.TabIndex = 5
         '
         'Btn_apply
         '
-        Me.Btn_apply.Location = New System.Drawing.Point(195, 110)
+        Me.Btn_apply.Location = New System.Drawing.Point(215, 110)
         Me.Btn_apply.Name = "Btn_apply"
         Me.Btn_apply.Size = New System.Drawing.Size(75, 23)
         Me.Btn_apply.TabIndex = 6
@@ -94,7 +94,7 @@ Partial Class config
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 12.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
-        Me.ClientSize = New System.Drawing.Size(284, 145)
+        Me.ClientSize = New System.Drawing.Size(304, 145)
         Me.Controls.Add(Me.Btn_apply)
         Me.Controls.Add(Me.Cmb_key2)
         Me.Controls.Add(Me.Lbl_key2)

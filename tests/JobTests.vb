@@ -45,6 +45,7 @@ Public Class JobTests
         Array.Clear(f0.simeilist, 0, 31)
         Array.Clear(f0.simeinot, 0, 31)
         Dim s = Opened(Of SIMEI8)(f0.SIMEI7ToolStripMenuItem)
+        Assert.True(s.Flp_num.ClientRectangle.Contains(s.Flp_num.Controls(29).Bounds))
         Dim colours = Function(c As Color) s.Flp_num.Controls.Cast(Of Control).Count(Function(b) b.BackColor = c)
         Dim called As New List(Of Integer)
         For k = 1 To 30
@@ -167,6 +168,7 @@ Public Class JobTests
         Settings.Default.Reload()
         c = Opened(Of config)(f0.SettingsToolStripMenuItem)
         Assert.True(c.Rdo_winter.Checked)
+        Assert.True(c.Lbl_key1.Right < c.Cmb_key1.Left)
         Assert.Equal(1, PrivateField(f0, "SummerOrWinter"))
         c.Close()
         Settings.Default.st1 = saved
