@@ -279,10 +279,13 @@ Public Class Form0
         Dim f As New config
         f.MdiParent = Me
         f.Show()
+        ' Show returns without waiting, so st1 is read once the window closes, after any choice.
         ' Only 0 or 1 replaces SummerOrWinter; any other st1 keeps the month-based value.
-        If f.st1 = 0 Or f.st1 = 1 Then
-            SummerOrWinter = f.st1
-        End If
+        AddHandler f.FormClosed, Sub()
+                                     If f.st1 = 0 Or f.st1 = 1 Then
+                                         SummerOrWinter = f.st1
+                                     End If
+                                 End Sub
     End Sub
 
     Private Sub LockToolStripMenuItem1_Click(sender As Object, e As EventArgs) Handles LockToolStripMenuItem1.Click

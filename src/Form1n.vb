@@ -25,8 +25,9 @@ Public Class Form1n
             num = rnd.Next(Num_min.Value, Num_max.Value + 1)
 
             B_cnt += 1
-            ' Over 120 draws landing only on called numbers is taken to mean the whole range has
-            ' been called.
+            ' Over 120 draws landing only on called numbers end the round only when no number in the
+            ' range is left uncalled; while one is left, drawing goes on.
+            If B_cnt > 120 And Array.IndexOf(B_chk, False, CInt(Num_min.Value) - 1, CInt(Num_max.Value - Num_min.Value) + 1) >= 0 Then B_cnt = 0
             If B_cnt > 120 Then
                 If MsgBox("全員の指名が終わりました。既指名データをリセットしますか？", MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
                     For i = 0 To 99

@@ -19,20 +19,21 @@ Public Class Form2n
     End Sub
 
     Private Sub WriteToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles WriteToolStripMenuItem.Click
-        Sfd_main.ShowDialog()
+        If Sfd_main.ShowDialog() <> DialogResult.OK Then Exit Sub
         If Sfd_main.FileName = "" Or Sfd_main.FileName = Nothing Then
             Exit Sub
         End If
         FileOpen(2, Sfd_main.FileName, OpenMode.Output)
-        ' Row 0 is written before the loop, which then steps down one row at a time until indexing
-        ' past the last row throws.
+        ' Row 0 is written before the loop, which then steps down one row at a time until the new
+        ' row at the end, or until indexing past the last row throws. An empty cell is written as an
+        ' empty line.
         Dgv_main.CurrentCell = Dgv_main(2, 0)
 
         Select Case Sfd_main.FilterIndex
             Case 1 'binary
                 Dim mcd As New MainModule.MainClass
                 ' The encoded line gets a trailing space before the line break.
-                Print(2, mcd.Code1(True, Dgv_main.CurrentCell.Value.ToString) + " " + vbCrLf)
+                Print(2, mcd.Code1(True, Convert.ToString(Dgv_main.CurrentCell.Value)) + " " + vbCrLf)
             Case 2 'text
                 Print(2, Dgv_main.CurrentCell.Value + vbCrLf)
         End Select
@@ -42,20 +43,17 @@ Public Class Form2n
             Catch ex As ArgumentOutOfRangeException
                 Exit Do
             End Try
+            If Dgv_main.CurrentCell.OwningRow.IsNewRow Then Exit Do
             Select Case Sfd_main.FilterIndex
                 Case 1 'binary
                     Try
                         Dim mcd As New MainModule.MainClass
-                        Print(2, mcd.Code1(True, Dgv_main.CurrentCell.Value.ToString) + " " + vbCrLf)
+                        Print(2, mcd.Code1(True, Convert.ToString(Dgv_main.CurrentCell.Value)) + " " + vbCrLf)
                     Catch ex As NullReferenceException
                         Exit Do
                     End Try
                 Case 2 'text
-                    Try
-                        Print(2, Dgv_main.CurrentCell.Value.ToString + vbCrLf)
-                    Catch ex As NullReferenceException
-                        Exit Do
-                    End Try
+                    Print(2, Dgv_main.CurrentCell.Value + vbCrLf)
             End Select
 
         Loop
@@ -65,7 +63,7 @@ Public Class Form2n
 
 
     Private Sub ReadToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ReadToolStripMenuItem.Click
-        Ofd_main.ShowDialog()
+        If Ofd_main.ShowDialog() <> DialogResult.OK Then Exit Sub
         If Ofd_main.FileName = "" Or Ofd_main.FileName = Nothing Then
             Exit Sub
         End If

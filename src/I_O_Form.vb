@@ -36,13 +36,19 @@ Public Class I_O_Form
             ' Files containing a DTD are rejected and no external resources are resolved.
             settings.DtdProcessing = System.Xml.DtdProcessing.Prohibit
             settings.XmlResolver = Nothing
+            ' Disposing the XmlReader closes the file too, also when ReadXml throws.
+            settings.CloseInput = True
             Using xmlReader As System.Xml.XmlReader = System.Xml.XmlReader.Create(reader, settings)
                 idSet.ReadXml(xmlReader)
             End Using
             reader.Close()
 
 
-            ' Without a Simei table IndexOf returns -1 and this lookup throws.
+            ' A file without a Simei table holds no SIMEI data, so nothing is imported.
+            If idSet.Tables.IndexOf("Simei") < 0 Then
+                MsgBox("指名データがないファイルです。", MsgBoxStyle.Exclamation)
+                Exit Sub
+            End If
             Dim memberTable As DataTable = idSet.Tables(idSet.Tables.IndexOf("Simei"))
             For Each row As DataRow In memberTable.Rows
                 ' The ID read from the file indexes all three arrays directly.

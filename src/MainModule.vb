@@ -242,7 +242,7 @@ Module MainModule
             makedata.Add(3.0, todays.Add(New TimeSpan(10, 40, 0)))
             makedata.Add(3.5, todays.Add(New TimeSpan(11, 25, 0)))
             makedata.Add(4.0, todays.Add(New TimeSpan(11, 35, 0)))
-            makedata.Add(4.5, todays.Add(New TimeSpan(12, 40, 0)))
+            makedata.Add(4.5, todays.Add(New TimeSpan(12, 20, 0)))
             makedata.Add(5.0, todays.Add(New TimeSpan(13, 0, 0)))
             makedata.Add(5.5, todays.Add(New TimeSpan(13, 45, 0)))
             makedata.Add(6.0, todays.Add(New TimeSpan(13, 55, 0)))

@@ -46,7 +46,8 @@ Public Class RandN
                 B_cnt += 1
 
                 ' After more than 120 draws in one click without hitting an unpicked number, the
-                ' range is treated as fully called.
+                ' range is treated as fully called once no number in it is left unpicked.
+                If B_cnt > 120 And Array.IndexOf(B_chk, False, CInt(Num_min.Value) - 1, CInt(Num_max.Value - Num_min.Value) + 1) >= 0 Then B_cnt = 0
                 If B_cnt > 120 Then
                     If MsgBox("全員の指名が終わりました。既指名データをリセットしますか？", vbYesNo) = vbYes Then
                         For g = 0 To 99

@@ -27,7 +27,9 @@ Public Class RandS
             ranum = rnd.Next(Convert.ToInt32(Num_min.Value), Convert.ToInt32(Num_max.Value + 1))
             Count += 1
 
-            ' Count counts draws in this click; 120 draws without a free number ends the round.
+            ' Count counts draws in this click; 120 draws without a free number ends the round once
+            ' no number in the range is left free.
+            If Count > 120 And Array.IndexOf(Log, False, CInt(Num_min.Value) - 1, CInt(Num_max.Value - Num_min.Value) + 1) >= 0 Then Count = 0
             If Count > 120 Then
                 If MsgBox("全員の指名が終わりました。既指名データをリセットしますか？", MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
                     Array.Clear(Log, 0, 100)

@@ -1,7 +1,7 @@
 Public Class config
     ''' <summary>
     ''' The saved season: 0 is summer (leave by 18:00), 1 is winter (17:30), -1 not chosen yet.
-    ''' Form0 reads it right after Show, so Load fills it.
+    ''' Load fills it from the saved setting, and Form0 reads it when the window closes.
     ''' </summary>
     Public st1 As Integer
 

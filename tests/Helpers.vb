@@ -55,7 +55,8 @@ Module Helpers
             act()
         Finally
             t.Dispose()
-            windows.ForEach(Sub(w) w.Dispose())
+            ' A file dialog keeps its window for its next ShowDialog.
+            windows.Where(Function(w) w.GetType().DeclaringType IsNot GetType(CommonDialog)).ToList().ForEach(Sub(w) w.Dispose())
         End Try
         Return shown
     End Function

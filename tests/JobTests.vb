@@ -98,14 +98,22 @@ Public Class JobTests
         For Each kind In {(1, ".4sc"), (2, ".txt")}
             Dim first = IO.Path.GetTempFileName() & kind.Item2, second = first & "2" & kind.Item2
             Dim a = Opened(Of Form2n)(f0.AnswerHiderToolStripMenuItem)
-            a.Dgv_main.Rows.Add("", "1", "あいう A")
-            a.Dgv_main.Rows.Add("", "2", "x")
+            a.Dgv_main.Rows.Add("", "1", Nothing)
+            a.Dgv_main.Rows.Add("", "2", "あいう A")
+            a.Dgv_main.Rows.Add("", "3", Nothing)
+            a.Dgv_main.Rows.Add("", "4", "x")
             WithFile(Sub() a.WriteToolStripMenuItem.PerformClick(), a.Sfd_main, first, kind.Item1)
             Dim b = Opened(Of Form2n)(f0.AnswerHiderToolStripMenuItem)
             WithFile(Sub() b.ReadToolStripMenuItem.PerformClick(), b.Ofd_main, first, kind.Item1)
-            Assert.Equal("あいう A", b.Dgv_main(2, 0).Value)
+            Assert.Equal({"", "あいう A", "", "x"}, b.Dgv_main.Rows.Cast(Of DataGridViewRow).Where(Function(r) Not r.IsNewRow).Select(Function(r) r.Cells(2).Value))
             WithFile(Sub() b.WriteToolStripMenuItem.PerformClick(), b.Sfd_main, second, kind.Item1)
             Assert.Equal(IO.File.ReadAllBytes(first), IO.File.ReadAllBytes(second))
+            ' Cancelling either dialog leaves the file and the rows as they were.
+            b.Dgv_main(2, 3).Value = "y"
+            Modal(Sub() b.WriteToolStripMenuItem.PerformClick())
+            Modal(Sub() b.ReadToolStripMenuItem.PerformClick())
+            Assert.Equal(IO.File.ReadAllBytes(first), IO.File.ReadAllBytes(second))
+            Assert.Equal(5, b.Dgv_main.RowCount)
             a.Close()
             b.Close()
         Next
@@ -161,15 +169,16 @@ Public Class JobTests
     Sub Settings_WinterIsKeptAndReachesForm0()
         Dim f0 = Main0()
         Dim saved = Settings.Default.st1
+        Settings.Default.st1 = 0
         Dim c = Opened(Of config)(f0.SettingsToolStripMenuItem)
         c.Rdo_winter.Checked = True
         c.Btn_apply.PerformClick()
         c.Close()
+        Assert.Equal(1, PrivateField(f0, "SummerOrWinter"))
         Settings.Default.Reload()
         c = Opened(Of config)(f0.SettingsToolStripMenuItem)
         Assert.True(c.Rdo_winter.Checked)
         Assert.True(c.Lbl_key1.Right < c.Cmb_key1.Left)
-        Assert.Equal(1, PrivateField(f0, "SummerOrWinter"))
         c.Close()
         Settings.Default.st1 = saved
         Settings.Default.Save()
@@ -240,6 +249,10 @@ Public Class JobTests
         Assert.Equal(2, called())
         WithFile(Sub() ioForm.Button2.PerformClick(), ioForm.OpenFileDialog1, path, 1)
         Assert.Equal(saved, f0.simeilist)
+        ' A file without the Simei table changes nothing.
+        IO.File.WriteAllText(path, "<garlerio_data><Other><ID>1</ID></Other></garlerio_data>")
+        WithFile(Sub() ioForm.Button2.PerformClick(), ioForm.OpenFileDialog1, path, 1)
+        Assert.Equal(saved, f0.simeilist)
         ' SIMEI8 redraws from the arrays on its timer: only the number saved as called stays black.
         Pump(Function() called() = 1, 3)
         Assert.Equal(1, called())
@@ -256,5 +269,7 @@ Public Class JobTests
         Assert.Equal({2.0, 2.5}, {r.stime.Key, r.etime.Key})
         Assert.Equal(33, r.percent)
         Assert.Equal(0, gs.getnowclass(tuesday.Add(New TimeSpan(9, 45, 0)), chart).percent)
+        ' The fourth lesson ends at 12:20, 45 minutes after 11:35.
+        Assert.Equal(4.5, gs.getnowclass(tuesday.Add(New TimeSpan(12, 30, 0)), chart).stime.Key)
     End Sub
 End Class

@@ -47,7 +47,7 @@ Public Class RuleTests
         Dim r1 = Opened(Of Form1n)(f0.RandomizerToolStripMenuItem)
         Dim rs = Opened(Of RandS)(f0.RandomizerSSToolStripMenuItem)
         Dim rn = Opened(Of RandN)(f0.RandomizerNNToolStripMenuItem)
-        For Each r In {(r1.Num_min, r1.Num_max, r1.Btn_num), (rs.Num_min, rs.Num_max, rs.Btn_num), (rn.Num_min, rn.Num_max, rn.Btn_name)}
+        For Each r In {(r1.Num_min, r1.Num_max, r1.Btn_num, r1.B_chk), (rs.Num_min, rs.Num_max, rs.Btn_num, rs.Log), (rn.Num_min, rn.Num_max, rn.Btn_name, rn.B_chk)}
             Dim press = Sub() r.Item3.PerformClick()
             r.Item2.Value = 2
             r.Item1.Value = 3
@@ -55,6 +55,14 @@ Public Class RuleTests
             r.Item1.Value = 2
             Assert.Null(Modal(press))
             Assert.Equal("全員の指名が終わりました。既指名データをリセットしますか？", Modal(press))
+            ' One number left of 100 is still found; 120 draws alone miss it about a third of the time.
+            r.Item1.Value = 1
+            r.Item2.Value = 100
+            For k = 0 To 19
+                For i = 0 To 99 : r.Item4(i) = i <> k : Next
+                Assert.Null(Modal(press))
+                Assert.True(r.Item4(k))
+            Next
         Next
         r1.Close()
         rs.Close()
