@@ -6,7 +6,7 @@ Imports Component
 
 Public Class Form0
     Public S1 As Boolean
-    Dim S2 As Boolean
+    Dim Locking As Boolean
     'simei7からコピペ―――――――――――――――――
     Public nowsimei As Color
     Public simeied As Color
@@ -19,9 +19,9 @@ Public Class Form0
     Dim _debug_ As Boolean
     '――――――――――――――――――――――――――――――
     Dim SummerOrWinter As Integer
-    Dim O As Integer
-    Dim OS1 As TimeSpan
-    Dim P As Double
+    Dim NowClass As Integer
+    Dim RestTime As TimeSpan
+    Dim Progress As Double
 
     ''' <summary>
     ''' Array bounds in VB are upper indices, so these hold 31 entries, 0 to 30, matching the 31
@@ -180,7 +180,7 @@ Public Class Form0
         MFirstToolStripMenuItem_Click(sender, e)
     End Sub
 
-    Private Sub SIMEI5ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles SIMEI7ToolStripMenuItem.Click
+    Private Sub SIMEI7ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles SIMEI7ToolStripMenuItem.Click
         OpenSIMEI()
     End Sub
 
@@ -223,7 +223,7 @@ Public Class Form0
     Private Sub BackgroundWorker1_DoWork(sender As Object, e As DoWorkEventArgs) Handles BackgroundWorker1.DoWork
         If BackgroundWorker1.CancellationPending Then
 
-            Do Until S2
+            Do Until Locking
             Loop
 
         End If
@@ -231,10 +231,10 @@ Public Class Form0
         Do
 
 
-            P = gs.GetNowCT(Now, SummerOrWinter, O, OS1)
+            Progress = gs.GetNowCT(Now, SummerOrWinter, NowClass, RestTime)
 
-            ' The value passed here goes unused; ProgressChanged reads the field P instead.
-            BackgroundWorker1.ReportProgress(CInt(P))
+            ' The value passed here goes unused; ProgressChanged reads the field Progress instead.
+            BackgroundWorker1.ReportProgress(CInt(Progress))
             Dim CheckTime As DateTime
             CheckTime = Now.AddSeconds(1)
             If BackgroundWorker1.CancellationPending Then
@@ -247,16 +247,16 @@ Public Class Form0
     End Sub
     Private Sub BackgroundWorker1_ProgressChanged(sender As Object, e As ProgressChangedEventArgs) Handles BackgroundWorker1.ProgressChanged
         Try
-            ' P is a fraction from 0 to 1, scaled for the bar, e.g. 0.25 gives 25. Outside that
-            ' range the bar and time label keep their last values.
-            If P >= 0 And P <= 1 Then
-                ToolStripProgressBar1.Value = CInt(P * 100)
-                ToolStripStatusLabel1.Text = OS1.ToString
+            ' Progress is a fraction from 0 to 1, scaled for the bar, e.g. 0.25 gives 25. Outside
+            ' that range the bar and time label keep their last values.
+            If Progress >= 0 And Progress <= 1 Then
+                ToolStripProgressBar1.Value = CInt(Progress * 100)
+                ToolStripStatusLabel1.Text = RestTime.ToString
             End If
 
 
             Dim gs As New MainModule.MainClass
-            ToolStripStatusLabel2.Text = gs.Class2Period(O)
+            ToolStripStatusLabel2.Text = gs.Class2Period(NowClass)
         Catch ex As Exception
             ' Cancelling slows the loop to one report every 5 seconds.
             BackgroundWorker1.CancelAsync()
@@ -290,11 +290,11 @@ Public Class Form0
 
     Private Sub LockToolStripMenuItem1_Click(sender As Object, e As EventArgs) Handles LockToolStripMenuItem1.Click
         Dim f As New lock
-        ' Show returns without waiting, so S2 is True only while CancelAsync runs.
-        S2 = True
+        ' Show returns without waiting, so Locking is True only while CancelAsync runs.
+        Locking = True
         BackgroundWorker1.CancelAsync()
         f.Show()
-        S2 = False
+        Locking = False
     End Sub
 
     Private Sub OpenSIMEI()
