@@ -11,15 +11,15 @@ Module MainModule
         ''' read by Class2Period. RestTime gets the elapsed time, except after school where it holds
         ''' the time left. Returns -1 when nothing matches, leaving both ByRef values unchanged.
         ''' </summary>
-        Function GetNowCT(NowTime As DateTime, SMWR As Integer, ByRef NowClass As Integer, ByRef RestTime As TimeSpan) As Double
-            Dim UT As DateTime
-            ' SMWR picks the final leave time: 0 is 18:00, 1 is 17:30. Any other value returns 0
-            ' at once with no outputs set.
-            If SMWR = 0 Or SMWR = 1 Then
-                If SMWR = 0 Then
-                    UT = New DateTime(NowTime.Year, NowTime.Month, NowTime.Day, 18, 0, 0)
-                ElseIf SMWR = 1 Then
-                    UT = New DateTime(NowTime.Year, NowTime.Month, NowTime.Day, 17, 30, 0)
+        Function GetNowCT(NowTime As DateTime, SummerOrWinter As Integer, ByRef NowClass As Integer, ByRef RestTime As TimeSpan) As Double
+            Dim LeaveTime As DateTime
+            ' SummerOrWinter picks the final leave time: 0 is 18:00, 1 is 17:30. Any other value
+            ' returns 0 at once with no outputs set.
+            If SummerOrWinter = 0 Or SummerOrWinter = 1 Then
+                If SummerOrWinter = 0 Then
+                    LeaveTime = New DateTime(NowTime.Year, NowTime.Month, NowTime.Day, 18, 0, 0)
+                ElseIf SummerOrWinter = 1 Then
+                    LeaveTime = New DateTime(NowTime.Year, NowTime.Month, NowTime.Day, 17, 30, 0)
                 End If
             Else
                 Return 0
@@ -108,9 +108,9 @@ Module MainModule
                                     ' Until 16:05 RestTime is the time left, and the ratio is that
                                     ' over itself plus 30 minutes; at 15:50 it is 15 / 45 = 0.33.
                                     Return RestTime.Ticks / RestTime.Add(New TimeSpan(0, 30, 0)).Ticks
-                                ElseIf NowTime.Ticks <= UT.Ticks Then
+                                ElseIf NowTime.Ticks <= LeaveTime.Ticks Then
                                     NowClass = 75
-                                    RestTime = New TimeSpan(UT.Ticks - NowTime.Ticks)
+                                    RestTime = New TimeSpan(LeaveTime.Ticks - NowTime.Ticks)
                                     Return 0
                                 Else
                                     NowClass = 80
@@ -218,9 +218,9 @@ Module MainModule
                                     Mid(N_Input(I), II, 1) = "0"
                             End Select
                         Next
-                        N_Output(I) = Chr(Val(Convert.ToInt32(N_Input(I), 2)))
+                        N_Output(I) = Chr(Convert.ToInt32(N_Input(I), 2))
                     Next
-                    Return String.Join("", New String(N_Output))
+                    Return New String(N_Output)
             End Select
             Return ""
         End Function
@@ -265,15 +265,15 @@ Module MainModule
         ''' </summary>
         Public Function getnowclass(ByVal nowtime As DateTime, ByVal chart As Dictionary(Of Double, DateTime)) As returning
             getnowclass = New returning
-            Dim count As Boolean = True
+            Dim etimeUnset As Boolean = True
             For Each c In chart
                 If c.Value.Ticks <= nowtime.Ticks Then
                     '現在より前
                     getnowclass.stime = c
-                ElseIf c.Value.Ticks >= nowtime.Ticks And count Then
+                ElseIf c.Value.Ticks >= nowtime.Ticks And etimeUnset Then
                     getnowclass.etime = c
                     ' Stops later entries from replacing etime.
-                    count = False
+                    etimeUnset = False
                 Else
                     '現在より後
                     Continue For
