@@ -44,12 +44,12 @@ Public Class RaSP
     End Sub
 
     Private Sub RaSP_KeyPress(sender As Object, e As KeyPressEventArgs) Handles MyBase.KeyPress
-        Dim rand As New Random, xRan As Integer, yRan As Integer, ContRollAndorza As Integer
+        Dim rand As New Random, xRan As Integer, yRan As Integer, RollCount As Integer
 
         Do
             xRan = rand.Next(SeatList.GetLength(0))
             yRan = rand.Next(SeatList.GetLength(1))
-            ContRollAndorza += 1
+            RollCount += 1
 
             ' Once every seat is picked, this press only clears them, which also ends the retry
             ' loop.
